@@ -147,4 +147,19 @@ Public Class MainWindowTests
                 Assert.True(main.IsDisposed)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub HowToPlayOpensTheRulesEachTime()
+        WithMainWindow(
+            Sub(main)
+                For Each time In {"first", "again"}
+                    main.HowToPlayToolStripMenuItem.PerformClick()
+                    Dim help = Application.OpenForms.OfType(Of frmHowTo)().Single()
+                    Assert.True(help.Visible, time)
+                    Assert.Contains("Spock vaporizes Rock", help.rtxRules.Text)
+                    Assert.NotNull(help.picGameLogic.Image)
+                    help.Close()
+                Next
+            End Sub)
+    End Sub
 End Class
