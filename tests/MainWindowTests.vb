@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports System.Threading
-Imports WindowsApplication1
 
 ''' <summary>
 ''' Runs the program as it starts, through My.MyApplication, on a thread of its own, and works its
