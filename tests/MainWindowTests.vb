@@ -67,6 +67,10 @@ Public Class MainWindowTests
         Return CType(button.BackgroundImage, Bitmap).GetPixel(0, 0) = image.GetPixel(0, 0)
     End Function
 
+    Private Shared Function Tally(main As frmRPSLS) As String()
+        Return {main.lblNumWins.Text, main.lblNumLosses.Text, main.lblNumTies.Text}
+    End Function
+
     Private Shared Function Hands(main As frmRPSLS) As (Name As String, Button As Button, Plain As Bitmap, Over As Bitmap, YourPick As Label)()
         Return {("Rock", main.btnRock, WindowsApplication1.My.Resources.rock, WindowsApplication1.My.Resources.rockOver, main.lblYourPickRock),
                 ("Paper", main.btnPaper, WindowsApplication1.My.Resources.paper, WindowsApplication1.My.Resources.paperOver, main.lblYourPickPap),
@@ -83,7 +87,7 @@ Public Class MainWindowTests
                 Assert.True(main.Visible)
                 Assert.All(Hands(main), Sub(hand) Assert.True(hand.Button.Visible AndAlso Shows(hand.Button, hand.Plain)))
                 Assert.Equal("Pick your poison", main.lblOutcome.Text)
-                Assert.Equal({"0", "0", "0"}, {main.lblNumWins.Text, main.lblNumLosses.Text, main.lblNumTies.Text})
+                Assert.Equal({"0", "0", "0"}, Tally(main))
             End Sub)
     End Sub
 
@@ -106,7 +110,7 @@ Public Class MainWindowTests
         WithMainWindow(
             Sub(main)
                 For Each hand In Hands(main)
-                    Dim tally = {CInt(main.lblNumWins.Text), CInt(main.lblNumLosses.Text), CInt(main.lblNumTies.Text)}
+                    Dim expected = Tally(main)
                     Dim asked = Answer(DialogResult.Yes)
                     Dim spin = Stopwatch.StartNew()
                     hand.Button.PerformClick()
@@ -117,8 +121,8 @@ Public Class MainWindowTests
                     Assert.True(main.lblCompPick.Visible)
                     Dim outcome = If(computer = hand.Name, 2, If(Beats(hand.Name).Contains(computer), 0, 1))
                     Assert.Equal({"You Win!", "You Lose!", "Tie game!"}(outcome), main.lblOutcome.Text)
-                    tally(outcome) += 1
-                    Assert.Equal(tally, {CInt(main.lblNumWins.Text), CInt(main.lblNumLosses.Text), CInt(main.lblNumTies.Text)})
+                    expected(outcome) = (CInt(expected(outcome)) + 1).ToString()
+                    Assert.Equal(expected, Tally(main))
                     Assert.All(Hands(main), Sub(h) Assert.True(Shows(h.Button, h.Plain) AndAlso Not h.YourPick.Visible, h.Name & " reset"))
                 Next
             End Sub)
@@ -134,7 +138,7 @@ Public Class MainWindowTests
                 Assert.Equal("Pick your poison", main.lblOutcome.Text)
                 Assert.False(main.lblCompPick.Visible)
                 Assert.False(main.lblYourPickRock.Visible)
-                Assert.Equal({"0", "0", "0"}, {main.lblNumWins.Text, main.lblNumLosses.Text, main.lblNumTies.Text})
+                Assert.Equal({"0", "0", "0"}, Tally(main))
             End Sub)
     End Sub
 
