@@ -224,8 +224,8 @@ Public Class frmRPSLS
 
         intMsgresult = MessageBox.Show("Are you sure you want to pick " & strUserChoice & "?", "Warning", MessageBoxButtons.YesNo, _
                             MessageBoxIcon.Information)
-        ' 7 is DialogResult.No. Any other answer goes on to play the round.
-        If intMsgresult = 7 Then 'the no button was pressed
+        ' Any answer other than No goes on to play the round.
+        If intMsgresult = DialogResult.No Then 'the no button was pressed
             Return
         End If
 
@@ -242,7 +242,7 @@ Public Class frmRPSLS
 
         intMsgresult = MessageBox.Show("Are you sure you want to pick " & strUserChoice & "?", "Warning", MessageBoxButtons.YesNo, _
                             MessageBoxIcon.Information)
-        If intMsgresult = 7 Then 'the no button was pressed
+        If intMsgresult = DialogResult.No Then 'the no button was pressed
             Return
         End If
 
@@ -257,7 +257,7 @@ Public Class frmRPSLS
 
         intMsgresult = MessageBox.Show("Are you sure you want to pick " & strUserChoice & "?", "Warning", MessageBoxButtons.YesNo, _
                             MessageBoxIcon.Information)
-        If intMsgresult = 7 Then 'the no button was pressed
+        If intMsgresult = DialogResult.No Then 'the no button was pressed
             Return
         End If
 
@@ -272,7 +272,7 @@ Public Class frmRPSLS
 
         intMsgresult = MessageBox.Show("Are you sure you want to pick " & strUserChoice & "?", "Warning", MessageBoxButtons.YesNo, _
                             MessageBoxIcon.Information)
-        If intMsgresult = 7 Then 'the no button was pressed
+        If intMsgresult = DialogResult.No Then 'the no button was pressed
             Return
         End If
 
@@ -287,7 +287,7 @@ Public Class frmRPSLS
 
         intMsgresult = MessageBox.Show("Are you sure you want to pick " & strUserChoice & "?", "Warning", MessageBoxButtons.YesNo, _
                             MessageBoxIcon.Information)
-        If intMsgresult = 7 Then 'the no button was pressed
+        If intMsgresult = DialogResult.No Then 'the no button was pressed
             Return
         End If
 
